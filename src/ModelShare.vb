@@ -493,7 +493,7 @@ Public Class ModelShare
         Dim cts As New CancellationTokenSource(1000)
         ' 创建一个局部函数，该函数将会在单独的线程中进行耗时任务
         Dim checkFileExists As Func(Of Boolean) = Function() As Boolean
-                                                      Return IO.File.Exists(filePath)
+                                                      Return System.IO.File.Exists(filePath)
 
                                                   End Function
 

@@ -21,7 +21,7 @@ End Class
 ''' </summary>
 Class ConfigHandler(Of T As {IConfigEntity, Class, New})
     Implements IConfigHandler(Of T)
-    Public Property ConfigEntity As T
+    Public Property ConfigEntity As T Implements IConfigHandler(Of T).ConfigEntity
     Public ReadOnly Property ConfigFileName As String
     Sub New()
         ConfigEntity = New T()
