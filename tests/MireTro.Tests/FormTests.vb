@@ -1,0 +1,72 @@
+Imports System.Globalization
+Imports System.Threading
+
+Public Class FormTests
+    Sub New()
+        Program.Ready()
+    End Sub
+
+    <Fact>
+    Sub LoginWindowShowsItsTextsInTheChosenLanguage()
+        Ui.Run(Sub()
+                   Program.SetLanguage("zh")
+                   Using zh As New Try_LoginForm()
+                       Assert.Equal("登录", Ui.Find(Of Button)(zh, "OK").Text)
+                       Assert.Equal("注册试用", Ui.Find(Of LinkLabel)(zh, "LinkLabel1").Text)
+                       Assert.Equal("*"c, Ui.Find(Of TextBox)(zh, "PasswordTextBox").PasswordChar)
+                   End Using
+                   Program.SetLanguage("en")
+                   Using en As New Try_LoginForm()
+                       Assert.Equal("Log in", Ui.Find(Of Button)(en, "OK").Text)
+                       Assert.Equal("User name (phone)", Ui.Find(Of Label)(en, "UsernameLabel").Text)
+                       Assert.Equal("Log in", en.Text)
+                   End Using
+                   Program.SetLanguage("zh")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SettingsWindowSelectsTheLanguageAndSavesTheAddress()
+        Dim handler = ConfigurationFactory(Of ConfigEntity).CreateConfigHandler()
+        Dim kept = File.ReadAllText(handler.GetConfigFilePath())
+        Try
+            Ui.Run(Sub()
+                       handler.ConfigEntity.Language = "en-us"
+                       Dim form As New Try_LoginSetting()
+                       form.Show()
+                       Dim languages = Ui.Find(Of ComboBox)(form, "ComboBox语言列表")
+                       Assert.Equal({"简体中文", "English"}, languages.Items.Cast(Of String)())
+                       Assert.Equal("English", languages.SelectedItem)
+                       Assert.Equal(handler.ConfigEntity.BaseAddress, Ui.Find(Of TextBox)(form, "TextBox路由地址").Text)
+
+                       languages.SelectedItem = "简体中文"
+                       Ui.Find(Of TextBox)(form, "TextBox路由地址").Text = "http://127.0.0.1:8123"
+                       Ui.Find(Of Button)(form, "Button保存").PerformClick()
+                       Assert.True(Ui.Pump(Function() form.IsDisposed))
+                       Assert.Equal({Word_list.配置文件保存成功请重启软件}, Ui.Messages)
+                   End Sub)
+            Dim saved = File.ReadAllText(handler.GetConfigFilePath())
+            Assert.Contains("""Language"":""zh-cn""", saved)
+            Assert.Contains("""BaseAddress"":""http://127.0.0.1:8123""", saved)
+        Finally
+            File.WriteAllText(handler.GetConfigFilePath(), kept)
+            handler.ReadConfig()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub LanguageResourcesFollowTheUiCulture()
+        Using form As New Form()
+            Assert.False(LanguageHelper.SetLanguage("noSelected", form))
+        End Using
+        Dim culture = Thread.CurrentThread.CurrentUICulture
+        Try
+            Thread.CurrentThread.CurrentUICulture = CultureInfo.GetCultureInfo("en")
+            Assert.Equal("Download", LanguageHelper.ApplyResourceString(GetType(Upgradation), "Button下载.Text"))
+            Thread.CurrentThread.CurrentUICulture = CultureInfo.GetCultureInfo("zh")
+            Assert.Equal("下载", LanguageHelper.ApplyResourceString(GetType(Upgradation), "Button下载.Text"))
+        Finally
+            Thread.CurrentThread.CurrentUICulture = culture
+        End Try
+    End Sub
+End Class
