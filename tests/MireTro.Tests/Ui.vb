@@ -66,6 +66,15 @@ Public Module Ui
         Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function
 
+    Public Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each inner In Descendants(child)
+                Yield inner
+            Next
+        Next
+    End Function
+
     Private Sub Answer(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse Seen.Contains(f) Then Continue For
@@ -74,8 +83,9 @@ Public Module Ui
                 Seen.Add(f)
                 Messages.Add(CStr(text.GetValue(f)))
                 f.Close()
-            ElseIf OnDialog IsNot Nothing AndAlso OnDialog(f) Then
+            ElseIf OnDialog IsNot Nothing Then
                 Seen.Add(f)
+                If Not OnDialog(f) Then Seen.Remove(f)
             End If
         Next
     End Sub
