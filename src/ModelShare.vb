@@ -46,7 +46,7 @@ Public Class ModelShare
                     ' Closing the reader also closes fs, so WriteAllText below can reopen the
                     ' file.
                     sr.Close()
-                    myStr = Replace(myStr, New文本内容, old文本内容)
+                    myStr = Replace(myStr, old文本内容, New文本内容)
                     My.Computer.FileSystem.WriteAllText(Filepath, myStr, False)
                 End If
         End Select
