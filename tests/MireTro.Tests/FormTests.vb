@@ -27,31 +27,27 @@ Public Class FormTests
 
     <Fact>
     Sub SettingsWindowSelectsTheLanguageAndSavesTheAddress()
-        Dim handler = ConfigurationFactory(Of ConfigEntity).CreateConfigHandler()
-        Dim kept = File.ReadAllText(handler.GetConfigFilePath())
-        Try
-            Ui.Run(Sub()
-                       handler.ConfigEntity.Language = "en-us"
-                       Dim form As New Try_LoginSetting()
-                       form.Show()
-                       Dim languages = Ui.Find(Of ComboBox)(form, "ComboBox语言列表")
-                       Assert.Equal({"简体中文", "English"}, languages.Items.Cast(Of String)())
-                       Assert.Equal("English", languages.SelectedItem)
-                       Assert.Equal(handler.ConfigEntity.BaseAddress, Ui.Find(Of TextBox)(form, "TextBox路由地址").Text)
+        Program.KeepingSettings(
+            Sub(handler)
+                Ui.Run(Sub()
+                           handler.ConfigEntity.Language = "en-us"
+                           Dim form As New Try_LoginSetting()
+                           form.Show()
+                           Dim languages = Ui.Find(Of ComboBox)(form, "ComboBox语言列表")
+                           Assert.Equal({"简体中文", "English"}, languages.Items.Cast(Of String)())
+                           Assert.Equal("English", languages.SelectedItem)
+                           Assert.Equal(handler.ConfigEntity.BaseAddress, Ui.Find(Of TextBox)(form, "TextBox路由地址").Text)
 
-                       languages.SelectedItem = "简体中文"
-                       Ui.Find(Of TextBox)(form, "TextBox路由地址").Text = "http://127.0.0.1:8123"
-                       Ui.Find(Of Button)(form, "Button保存").PerformClick()
-                       Assert.True(Ui.Pump(Function() form.IsDisposed))
-                       Assert.Equal({Word_list.配置文件保存成功请重启软件}, Ui.Messages)
-                   End Sub)
-            Dim saved = File.ReadAllText(handler.GetConfigFilePath())
-            Assert.Contains("""Language"":""zh-cn""", saved)
-            Assert.Contains("""BaseAddress"":""http://127.0.0.1:8123""", saved)
-        Finally
-            File.WriteAllText(handler.GetConfigFilePath(), kept)
-            handler.ReadConfig()
-        End Try
+                           languages.SelectedItem = "简体中文"
+                           Ui.Find(Of TextBox)(form, "TextBox路由地址").Text = "http://127.0.0.1:8123"
+                           Ui.Find(Of Button)(form, "Button保存").PerformClick()
+                           Assert.True(Ui.Pump(Function() form.IsDisposed))
+                           Assert.Equal({Word_list.配置文件保存成功请重启软件}, Ui.Messages)
+                       End Sub)
+                Dim saved = File.ReadAllText(handler.GetConfigFilePath())
+                Assert.Contains("""Language"":""zh-cn""", saved)
+                Assert.Contains("""BaseAddress"":""http://127.0.0.1:8123""", saved)
+            End Sub)
     End Sub
 
     <Fact>

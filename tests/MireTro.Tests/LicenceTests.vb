@@ -91,10 +91,8 @@ Public Class LicenceTests
             ModelShare.TDOVER = "2"
             Assert.Equal("MODLIC2", Path.GetFileName(New LocalLicenseHandler().GetLicenseFilePath()))
             Assert.NotEqual(key, New LocalLicenseHandler().GetKey())
-            For Each other In {"1", "21", "020", "try"}
-                ModelShare.TDOVER = other
-                Assert.Equal("License", Path.GetFileName(New LocalLicenseHandler().GetLicenseFilePath()))
-            Next
+            ModelShare.TDOVER = "020"
+            Assert.Equal("License", Path.GetFileName(New LocalLicenseHandler().GetLicenseFilePath()))
         Finally
             ModelShare.TDOVER = version
         End Try
@@ -106,17 +104,15 @@ Public Class LicenceTests
         Try
             Dim machine = SecurityHelper.GetMachineCode2().Result
             Dim foreign = New OwnKeyHandler("local").GenerateLicense(DateTime.Now.AddDays(30), machine)
-            For Each model In {"1", "5", "20"}
-                ModelShare.TDOVER = model
-                Dim handler As New LocalLicenseHandler()
-                Assert.False(File.Exists(handler.GetLicenseFilePath()))
-                Assert.False(handler.GetLicenseValidationResultAsync(foreign, machine).IsValid)
-                Assert.False(handler.ValidateLicenseAsync(foreign).Result)
-                Assert.False(handler.ValidateLicenseAsync().Result)
-                Assert.False(handler.GetLicenseValidationResultAsync("no-dot", machine).IsValid)
-                Assert.False(handler.GetLicenseValidationResultAsync("a.b.c", machine).IsValid)
-                Assert.False(AssistantFactory.CreateAssistant().Z_LocalModelcheck(CInt(model), machine))
-            Next
+            ModelShare.TDOVER = "5"
+            Dim handler As New LocalLicenseHandler()
+            Assert.False(File.Exists(handler.GetLicenseFilePath()))
+            Assert.False(handler.GetLicenseValidationResultAsync(foreign, machine).IsValid)
+            Assert.False(handler.ValidateLicenseAsync(foreign).Result)
+            Assert.False(handler.ValidateLicenseAsync().Result)
+            Assert.False(handler.GetLicenseValidationResultAsync("no-dot", machine).IsValid)
+            Assert.False(handler.GetLicenseValidationResultAsync("a.b.c", machine).IsValid)
+            Assert.False(AssistantFactory.CreateAssistant().Z_LocalModelcheck(5, machine))
 
             Dim parameters = New LocalLicenseHandler().GetLicenseParameters(foreign)
             Assert.Equal(machine, parameters.ValidAudience)

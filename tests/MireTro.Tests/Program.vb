@@ -50,6 +50,18 @@ Public Module Program
         End SyncLock
     End Function
 
+    ''' <summary>Runs the body with the program's settings handler, then puts config.json back.</summary>
+    Public Sub KeepingSettings(body As Action(Of IConfigHandler(Of ConfigEntity)))
+        Dim handler = ConfigurationFactory(Of ConfigEntity).CreateConfigHandler()
+        Dim kept = File.ReadAllText(handler.GetConfigFilePath())
+        Try
+            body(handler)
+        Finally
+            File.WriteAllText(handler.GetConfigFilePath(), kept)
+            handler.ReadConfig()
+        End Try
+    End Sub
+
     ''' <summary>Writes Config.config with this language and reads it as the program does.</summary>
     Public Sub SetLanguage(code As String)
         Config.WriteConfig2(New ConfigModel With {.mLanguage = code}, MireTro.IO.BaseConfigPath)

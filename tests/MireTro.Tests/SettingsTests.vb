@@ -22,26 +22,22 @@ Public Class SettingsTests
 
     <Fact>
     Sub ConfigHandlerSavesReadsAndFallsBack()
-        Dim handler = ConfigurationFactory(Of ConfigEntity).CreateConfigHandler()
-        Dim kept = File.ReadAllText(handler.GetConfigFilePath())
-        Try
-            Assert.Equal(System.IO.Path.Combine(MireTro.IO.DirectoryName, "Backup", "config.json"), handler.GetConfigFilePath())
-            handler.ConfigEntity.UserName = "13812345678"
-            Assert.True(handler.SaveConfig())
-            handler.ConfigEntity = New ConfigEntity()
-            Assert.Equal("13812345678", handler.ReadConfig().UserName)
+        Program.KeepingSettings(
+            Sub(handler)
+                Assert.Equal(System.IO.Path.Combine(MireTro.IO.DirectoryName, "Backup", "config.json"), handler.GetConfigFilePath())
+                handler.ConfigEntity.UserName = "13812345678"
+                Assert.True(handler.SaveConfig())
+                handler.ConfigEntity = New ConfigEntity()
+                Assert.Equal("13812345678", handler.ReadConfig().UserName)
 
-            handler.ConfigEntity.BaseAddress = "http://127.0.0.1:5000"
-            handler.ConfigEntity.Language = "en-us"
-            Assert.Equal("http://127.0.0.1:5000/api/en-us/", handler.GetBaseAddress())
+                handler.ConfigEntity.BaseAddress = "http://127.0.0.1:5000"
+                handler.ConfigEntity.Language = "en-us"
+                Assert.Equal("http://127.0.0.1:5000/api/en-us/", handler.GetBaseAddress())
 
-            File.WriteAllText(handler.GetConfigFilePath(), "{not json")
-            Dim fallback = handler.ReadConfig()
-            Assert.Equal(New ConfigEntity().BaseAddress, fallback.BaseAddress)
-            Assert.Equal("", fallback.UserName)
-        Finally
-            File.WriteAllText(handler.GetConfigFilePath(), kept)
-            handler.ReadConfig()
-        End Try
+                File.WriteAllText(handler.GetConfigFilePath(), "{not json")
+                Dim fallback = handler.ReadConfig()
+                Assert.Equal(New ConfigEntity().BaseAddress, fallback.BaseAddress)
+                Assert.Equal("", fallback.UserName)
+            End Sub)
     End Sub
 End Class
