@@ -26,6 +26,27 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Sub LoginWindowOpensTheRegistrationAndSettingsWindows()
+        Ui.Run(Sub()
+                   Dim opened As New List(Of Form)
+                   Ui.OnDialog = Function(f)
+                                     If TypeOf f Is Try_LoginForm Then Return False
+                                     opened.Add(f)
+                                     f.Close()
+                                     Return True
+                                 End Function
+                   Using login As New Try_LoginForm()
+                       login.Show()
+                       Ui.Click(Ui.Find(Of LinkLabel)(login, "LinkLabel1"))
+                       Ui.Find(Of Button)(login, "Button登录设置").PerformClick()
+                   End Using
+                   Assert.IsType(Of Try_PhoneReg)(opened(0))
+                   Assert.IsType(Of Try_LoginSetting)(opened(1))
+                   Assert.Equal(2, opened.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub SettingsWindowSelectsTheLanguageAndSavesTheAddress()
         Program.KeepingSettings(
             Sub(handler)

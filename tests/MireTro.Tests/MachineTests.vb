@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class MachineTests
     Sub New()
         Program.Ready()
@@ -36,8 +34,8 @@ Public Class MachineTests
         Try
             Ui.Run(Sub()
                        Using login As New Try_LoginForm(), settings As New Try_LoginSetting()
-                           Click(Ui.Find(Of LinkLabel)(login, "LinkLabel注册"))
-                           Click(Ui.Find(Of LinkLabel)(settings, "LinkLabel1"))
+                           Ui.Click(Ui.Find(Of LinkLabel)(login, "LinkLabel注册"))
+                           Ui.Click(Ui.Find(Of LinkLabel)(settings, "LinkLabel1"))
                        End Using
                    End Sub)
             Assert.True(Ui.Pump(Function() File.ReadAllLines(log).Length = 2))
@@ -46,10 +44,5 @@ Public Class MachineTests
             Environment.SetEnvironmentVariable("EXPLORER_LOG", Nothing)
             File.Delete(log)
         End Try
-    End Sub
-
-    Private Shared Sub Click(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
-            Invoke(link, {New LinkLabelLinkClickedEventArgs(New LinkLabel.Link())})
     End Sub
 End Class

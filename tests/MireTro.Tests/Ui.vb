@@ -66,6 +66,12 @@ Public Module Ui
         Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>Follows a link as a click on it does.</summary>
+    Public Sub Click(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
+            Invoke(link, {New LinkLabelLinkClickedEventArgs(New LinkLabel.Link())})
+    End Sub
+
     Public Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
         For Each child As Control In parent.Controls
             Yield child
