@@ -7,8 +7,6 @@ Public Partial Class Language_en
     ''' Each override below is an auto-property with no initializer in this part, so it reads
     ''' Nothing until assigned. Because it overrides, code that holds a Language_zh reference to a
     ''' Language_en object gets this value instead of the base one.
-    ''' </summary>
-    ''' <summary>
     ''' 组队模块在线文档URL
     ''' </summary>
     Overrides Property 组队模块在线文档URL As String
