@@ -1,8 +1,10 @@
 ' Stand-in for the maker's web service, which is not to be had: accounts (verification code by text
 ' message, trial registration, login), the user record with its download count, and the installer
-' versions to download. Run with mono: AccountService.exe PORT FILES-FOLDER. It listens on
-' 127.0.0.1:PORT under /api/{language}/, keeps its users in memory, prints each request and prints
-' the verification code in place of the text message. Each sub-folder of FILES-FOLDER is a version.
+' versions to download. Run with mono: AccountService.exe PORT FILES-FOLDER USERS-FILE. It listens
+' on 127.0.0.1:PORT under /api/{language}/, keeps its users in USERS-FILE (JSON, read at its start
+' when it exists and written after each change to a user; codes and tokens stay in memory), prints
+' each request and prints the verification code in place of the text message. Each sub-folder of
+' FILES-FOLDER is a version.
 Imports System.IO
 Imports System.Net
 Imports System.Security
@@ -16,9 +18,12 @@ Module AccountService
     Private ReadOnly Tokens As New Dictionary(Of String, ServiceUserEntity)
     Private ReadOnly Random As New Random()
     Private Files As String
+    Private UsersFile As String
 
     Sub Main(args As String())
         Files = Path.GetFullPath(args(1))
+        UsersFile = Path.GetFullPath(args(2))
+        If File.Exists(UsersFile) Then Users.AddRange(JsonConvert.DeserializeObject(Of List(Of ServiceUserEntity))(File.ReadAllText(UsersFile)))
         Dim listener As New HttpListener()
         listener.Prefixes.Add($"http://127.0.0.1:{Integer.Parse(args(0))}/")
         listener.Start()
@@ -58,6 +63,7 @@ Module AccountService
                     Reply(context, 200, JsonConvert.SerializeObject(user), "application/json")
                 ElseIf route = "users/CompleteFirstDownload1" OrElse route = "users/CompleteFirstDownload2" Then
                     user.Lan_password = route.Last()
+                    SaveUsers()
                     Reply(context, 200, "")
                 Else
                     Reply(context, 404, "Not found")
@@ -90,6 +96,7 @@ Module AccountService
             Codes.Remove(model.BizId)
             Users.Add(New ServiceUserEntity With {.ID = Users.Count + 1, .UserName = model.UserName, .Phone = model.Phone,
                       .Email = model.Email, .Password = model.Password, .Logins = New List(Of ServiceLoginEntity)})
+            SaveUsers()
             Reply(context, 200, "")
         End If
     End Sub
@@ -102,6 +109,7 @@ Module AccountService
             Return
         End If
         user.Logins.Add(New ServiceLoginEntity With {.UserID = user.ID, .MachineCode = model.Mac, .LoginDate = DateTime.Now})
+        SaveUsers()
         Dim token = Guid.NewGuid().ToString("N")
         Tokens(token) = user
         Reply(context, 200, token)
@@ -129,6 +137,12 @@ Module AccountService
             context.Response.AddHeader("Content-Disposition", "attachment; filename*=UTF-8''" & Uri.EscapeDataString(names(1)))
             Reply(context, 200, bytes, "application/octet-stream")
         End If
+    End Sub
+
+    ''' <summary>Writes the users to USERS-FILE, leaving out empty and default values.</summary>
+    Private Sub SaveUsers()
+        File.WriteAllText(UsersFile, JsonConvert.SerializeObject(Users, Formatting.Indented,
+                          New JsonSerializerSettings With {.DefaultValueHandling = DefaultValueHandling.Ignore}))
     End Sub
 
     Private Function Read(Of T)(context As HttpListenerContext) As T

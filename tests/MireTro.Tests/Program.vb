@@ -3,7 +3,9 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' The program's files beside the built MireTro.exe, laid once a process before the first test:
-''' the account service stand-in on a free port of this machine, Backup/config.json pointing at it,
+''' the account service stand-in on a free port of this machine, with a users file of its own in the
+''' temporary folder (xunit runs the tests in an AppDomain of their own, whose unloading ends the
+''' stand-in and deletes the file), Backup/config.json pointing at it,
 ''' and Config.config in Chinese, read before Word_list's first use, so Word_list holds the Chinese
 ''' texts.
 ''' </summary>
@@ -24,8 +26,9 @@ Public Module Program
         free.Start()
         Dim port = CType(free.LocalEndpoint, IPEndPoint).Port
         free.Stop()
+        Dim users = Path.Combine(Path.GetTempPath(), $"MireTro.Tests.users.{Guid.NewGuid():N}.json")
         Dim service = New Process With {.StartInfo = New ProcessStartInfo("mono") With {
-            .Arguments = $"""{Root}/stubs/AccountService/bin/Debug/net48/AccountService.exe"" {port} ""{Root}/stubs/AccountService/files""",
+            .Arguments = $"""{Root}/stubs/AccountService/bin/Debug/net48/AccountService.exe"" {port} ""{Root}/stubs/AccountService/files"" ""{users}""",
             .UseShellExecute = False, .RedirectStandardOutput = True}}
         AddHandler service.OutputDataReceived, Sub(sender, e)
                                                    SyncLock ServiceOutput
@@ -34,7 +37,11 @@ Public Module Program
                                                End Sub
         service.Start()
         service.BeginOutputReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() service.Kill()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             service.Kill()
+                                                             service.WaitForExit()
+                                                             File.Delete(users)
+                                                         End Sub
         Ui.Pump(Function() Output().Any(Function(line) line.StartsWith("listening")))
 
         Directory.CreateDirectory(MireTro.IO.LICfolder)
