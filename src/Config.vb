@@ -86,7 +86,7 @@ Public Class Config
             ' Replaces the whole file. On failure it only shows the error and returns.
             File.WriteAllText(ConfFilePath, lines.ToString())
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -106,10 +106,9 @@ Public Class Config
         '通过反射获取 ConfigModel 的属性（属性名 = 配置文件的键）'属性存在才赋值
         '暂存为object类型(inttoobject/stringtoobject/boolantoobject) ,按类型正确赋值
         For Each line As String In File.ReadAllLines(Conffilepath)
-            Dim parts As String() = line.Split("="c)
-            ' A line counts only if it splits into exactly two parts, so a value that itself
-            ' contains '=' (e.g. "mNV=a=b" gives three parts) is skipped and that property keeps
-            ' its default. "key=" still gives two parts, with an empty value.
+            Dim parts As String() = line.Split({"="c}, 2)
+            ' Split at the first '=' only, so a value that itself contains '=' (e.g. "mNV=a=b"
+            ' gives "a=b") is kept; a line without '=' is skipped. "key=" gives an empty value.
             If parts.Length <> 2 Then Continue For
             Dim key As String = parts(0)
             Dim value As String = parts(1)

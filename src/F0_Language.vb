@@ -29,7 +29,8 @@ Public Class F0_Language
     End Sub
 
     Private Sub F0_Languageﾛｰﾄﾞ(sender As Object, e As EventArgs) Handles MyBase.Load
-        ComboBoxLanguage.SelectedIndex = 1
+        ' English only when OnLoad found no saved language to select.
+        If ComboBoxLanguage.SelectedIndex < 0 Then ComboBoxLanguage.SelectedIndex = 1
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button确认.Click
         ' Any text other than "English" gives "zh".

@@ -66,18 +66,18 @@ Public Class LanguageHelper
     End Function
 
     ''' <summary>
-    ''' CM is set only by Check_Language, so that must run first. Values other than en, zh and ja
-    ''' keep the previous BaseLanguage.
+    ''' CM is set only by Check_Language, so that must run first. Values other than en and ja give
+    ''' Chinese, as Check_Language treats them.
     ''' </summary>
     Public Shared ReadOnly Property 基本语言 As Language_zh
         Get
             Select Case CM.mLanguage
                 Case "en"
                     BaseLanguage = New Language_en
-                Case "zh"
-                    BaseLanguage = New Language_zh
                 Case "ja"
                     BaseLanguage = New Language_ja
+                Case Else
+                    BaseLanguage = New Language_zh
             End Select
             Return BaseLanguage
         End Get
@@ -92,9 +92,8 @@ Public Class LanguageHelper
         For Each c As Control In control.Controls
             res.ApplyResources(c, c.Name)
             ApplyResouce(c, res)
-            ' IsSubclassOf is strict, so this matches only types derived from ToolStrip, not
-            ' ToolStrip itself.
-            If c.[GetType]().IsSubclassOf(GetType(ToolStrip)) Then
+            ' A ToolStrip itself or any type derived from it.
+            If TypeOf c Is ToolStrip Then
                 ApplyResouce(TryCast(c, ToolStrip), res)
             End If
         Next

@@ -15,7 +15,7 @@ Public Class ModelShare
             Try
                 Directory.CreateDirectory(path)
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "Z_err12")
+                MsgBox(ex.Message, MsgBoxStyle.Information, "Z_err12")
                 Return False
             End Try
         End If
@@ -58,7 +58,7 @@ Public Class ModelShare
     Public Shared Property TDOVER As String = "1"
     Public Shared Property ServiceURL As String = "http://ucenter.example"
     Public Shared Property Ngfuhao方法替换_有空格下划线处理成功flag As Boolean = False
-    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef dwFlags As Long, ByVal dwReserved As Long) As Long
+    Private Declare Function InternetGetConnectedState Lib "wininet.dll" (ByRef dwFlags As Integer, ByVal dwReserved As Integer) As Boolean
     Public Shared Property 判断是否使用代理服务器flag As Boolean = False
     Public Shared Assistant As IAssistant = AssistantFactory.CreateAssistant(Nothing)
     Public Shared errors As Integer
@@ -161,6 +161,7 @@ Public Class ModelShare
         End If
         '1.4、显示
         If dlg1.ShowDialog() = DialogResult.OK Then
+            上次浏览文件夹位置 = dlg1.SelectedPath
             Return dlg1.SelectedPath
         Else
             ' A cancelled dialog returns Nothing, which callers must check for.
@@ -197,10 +198,10 @@ Public Class ModelShare
         End If
         Try
             smtpClient.Send(mailMessage)
-            MsgBox(Word_list.邮件发送成功, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
+            MsgBox(Word_list.邮件发送成功, MsgBoxStyle.Information, Word_list.提示)
             Return True
         Catch ex As Exception
-            MsgBox(Word_list.邮件发送失败, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
+            MsgBox(Word_list.邮件发送失败, MsgBoxStyle.Information, Word_list.提示)
             Return False
         End Try
     End Function
@@ -280,7 +281,7 @@ Public Class ModelShare
                             My.Computer.FileSystem.DeleteDirectory(str_dirs(i), Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
                         End If
                     Catch ex As Exception
-                        MsgBox(ex)
+                        MsgBox(ex.Message)
                     End Try
                 End If
             Next
@@ -312,12 +313,12 @@ Public Class ModelShare
     End Sub
     'Get the system internetConnectionState
     Shared Function NetCon() As Boolean
-        Dim flag As Long = 0
+        Dim flag As Integer = 0
         If InternetGetConnectedState(flag, 0) Then
             判断是否使用代理服务器(ServiceURL)
             Return True
         Else
-            MsgBox(Word_list.未连接网络, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
+            MsgBox(Word_list.未连接网络, MsgBoxStyle.Information, Word_list.提示)
             Return False
         End If
     End Function
@@ -337,7 +338,7 @@ Public Class ModelShare
             是否使用代理服务器flag = True
             Dim tmpproxy As Uri
             tmpproxy = proxy.GetProxy(New Uri(ip))
-            MsgBox(Word_list.正在使用代理服务器 + tmpproxy.ToString(), MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.警告)
+            MsgBox(Word_list.正在使用代理服务器 + tmpproxy.ToString(), MsgBoxStyle.Information, Word_list.警告)
 
 
             Return tmpproxy.ToString()
@@ -347,7 +348,7 @@ Public Class ModelShare
 
 
     '设置文件名不可用的符号
-    Public Shared Sub Ngfuhao方法警告并提示(kk As String)
+    Public Shared Sub Ngfuhao方法警告并提示(ByRef kk As String)
         If Not Ngfuhao方法警告(kk) Then
             kk = String.Empty
             MsgBox(Word_list.不可使用以下符号 & vbLf & "\、/、:、*、?、" & Chr(34) & "、<、>、|", MsgBoxStyle.Information)

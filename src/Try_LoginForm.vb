@@ -57,10 +57,8 @@ Public Class Try_LoginForm
             Z_mc = Await 判断CPUorMAC()
         End If
         If Z_mc Is Nothing Then
-            MsgBox(机器码获取存在问题, vbAbortRetryIgnore + vbYesNo, 提示)
+            MsgBox(机器码获取存在问题, vbInformation, 提示)
             Me.Close()
-        Else
-            MyBase.OnLoad(e)
         End If
     End Sub
 
@@ -80,7 +78,7 @@ Public Class Try_LoginForm
                 ' A value of 2 blocks the user: no token is set and DialogResult is left
                 ' unchanged.
                 If Lan_password = 2 Then
-                    MsgBox(您已超过最大下载次数限制, vbAbortRetryIgnore + vbYesNo, 提示)
+                    MsgBox(您已超过最大下载次数限制, vbInformation, 提示)
                     Exit Sub
                 End If
                 HttpClientFactory.SetToken(HttpClient, js)

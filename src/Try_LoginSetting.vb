@@ -32,10 +32,10 @@ Public Class Try_LoginSetting
 
 
         ' 保存代码
-        Dim selectedLanguage As String = ComboBox语言列表.SelectedItem.ToString()
+        Dim selectedLanguage As String = ComboBox语言列表.SelectedItem?.ToString()
         ' The list is a DropDownList filled only from the dictionary keys, so any selected item
-        ' has an entry here.
-        ConfigHandler.ConfigEntity.Language = LanguageDictionary(selectedLanguage) ' 获取对应的语言值
+        ' has an entry here; with none selected the stored language stays.
+        If selectedLanguage IsNot Nothing Then ConfigHandler.ConfigEntity.Language = LanguageDictionary(selectedLanguage) ' 获取对应的语言值
         ConfigHandler.ConfigEntity.BaseAddress = TextBox路由地址.Text
         ConfigHandler.SaveConfig()
         MessageBox.Show(WORD_LIST.配置文件保存成功请重启软件)

@@ -27,7 +27,7 @@ Public Class Try_PhoneReg
         For Each ngemail As String In DiyEntity.NGEmail
             If InStr(TextBox邮箱.Text, ngemail) > 0 Then
                 TextBox邮箱.Clear()
-                MsgBox(Word_list.请查看禁用邮件列表, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
+                MsgBox(Word_list.请查看禁用邮件列表, MsgBoxStyle.Information, Word_list.提示)
                 Exit Sub
             End If
         Next
@@ -118,9 +118,9 @@ Public Class Try_PhoneReg
 
             Dim response = Await Assistant.HttpClient.PostAsJsonAsync("account/register", userRegisterModel)
             If response.IsSuccessStatusCode Then
-                MsgBox(Word_list.验证码也是TDO登录密码, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
-                MsgBox(Word_list.验证码也是TDO登录密码, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
-                MsgBox(Word_list.验证码也是TDO登录密码, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, Word_list.提示)
+                MsgBox(Word_list.验证码也是TDO登录密码, MsgBoxStyle.Information, Word_list.提示)
+                MsgBox(Word_list.验证码也是TDO登录密码, MsgBoxStyle.Information, Word_list.提示)
+                MsgBox(Word_list.验证码也是TDO登录密码, MsgBoxStyle.Information, Word_list.提示)
                 MessageBox.Show(Word_list.注册成功您的手机验证码也是SWTDO登录密码)
                 Me.Close()
             Else

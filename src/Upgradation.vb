@@ -26,7 +26,11 @@ Public Class Upgradation
     End Sub
 
     Private Async Sub Upgradation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Await RefreshData()
+        Try
+            Await RefreshData()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Async Sub Button下载_Click(sender As Object, e As EventArgs) Handles Button下载.Click
@@ -53,6 +57,9 @@ Public Class Upgradation
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
+                ' The bar stops and the button is enabled again, so the user can retry.
+                Me.ProgressBar1.Visible = False
+                Button下载.Enabled = True
             End Try
         End If
 

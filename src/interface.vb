@@ -45,8 +45,9 @@ Class ConfigHandler(Of T As {IConfigEntity, Class, New})
             Dim JsonStr As String = System.IO.File.ReadAllText(ConfigFilePath)
 
             Try
-                ' Properties missing from the JSON keep the defaults set by New T.
-                ConfigEntity = Newtonsoft.Json.JsonConvert.DeserializeObject(Of T)(JsonStr)
+                ' Properties missing from the JSON keep the defaults set by New T, and an empty
+                ' file or a JSON null gives the defaults.
+                ConfigEntity = If(Newtonsoft.Json.JsonConvert.DeserializeObject(Of T)(JsonStr), New T())
             Catch ex As Exception
                 ' Defaults replace a corrupt file in memory only; the file is rewritten on the
                 ' next save.

@@ -1,7 +1,7 @@
 /* Stand-in for Windows' wininet.dll: only InternetGetConnectedState, as ModelShare declares it
- * (ByRef Long flags, ByVal Long reserved, returns Long). Connected, with the LAN flag, while a
- * network interface other than loopback is up and running. Built into libwininet.so, which Mono
- * finds for "wininet.dll" through LD_LIBRARY_PATH. */
+ * (ByRef Integer flags, ByVal Integer reserved, returns a BOOL). Connected, with the LAN flag,
+ * while a network interface other than loopback is up and running. Built into libwininet.so,
+ * which Mono finds for "wininet.dll" through LD_LIBRARY_PATH. */
 #include <ifaddrs.h>
 #include <net/if.h>
 #include <stdint.h>
@@ -9,10 +9,10 @@
 #define INTERNET_CONNECTION_LAN 0x02
 #define INTERNET_CONNECTION_OFFLINE 0x20
 
-int64_t InternetGetConnectedState(int64_t *flags, int64_t reserved)
+int32_t InternetGetConnectedState(uint32_t *flags, uint32_t reserved)
 {
     struct ifaddrs *all, *one;
-    int64_t connected = 0;
+    int32_t connected = 0;
     (void)reserved;
     if (getifaddrs(&all) == 0) {
         for (one = all; one; one = one->ifa_next)

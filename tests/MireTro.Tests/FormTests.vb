@@ -20,6 +20,11 @@ Public Class FormTests
                        Assert.Equal("Log in", Ui.Find(Of Button)(en, "OK").Text)
                        Assert.Equal("User name (phone)", Ui.Find(Of Label)(en, "UsernameLabel").Text)
                        Assert.Equal("Log in", en.Text)
+                       Dim bar As New ToolStrip(), item As New ToolStripButton() With {.Name = "OK"}
+                       bar.Items.Add(item)
+                       en.Controls.Add(bar)
+                       Assert.True(LanguageHelper.SetLanguage("en", en))
+                       Assert.Equal("Log in", item.Text)
                    End Using
                    Program.SetLanguage("zh")
                End Sub)
@@ -68,6 +73,15 @@ Public Class FormTests
                 Dim saved = File.ReadAllText(handler.GetConfigFilePath())
                 Assert.Contains("""Language"":""zh-cn""", saved)
                 Assert.Contains("""BaseAddress"":""http://127.0.0.1:8123""", saved)
+
+                handler.ConfigEntity.Language = "ja-jp"
+                Ui.Run(Sub()
+                           Dim form As New Try_LoginSetting()
+                           form.Show()
+                           Assert.Null(Ui.Find(Of ComboBox)(form, "ComboBox语言列表").SelectedItem)
+                           Ui.Find(Of Button)(form, "Button保存").PerformClick()
+                       End Sub)
+                Assert.Contains("""Language"":""ja-jp""", File.ReadAllText(handler.GetConfigFilePath()))
             End Sub)
     End Sub
 

@@ -94,6 +94,37 @@ Public Class ServiceTests
     End Sub
 
     <Fact>
+    Sub DownloadWindowShowsErrorsAndLetsTheUserTryAgain()
+        Dim beta = Directory.CreateDirectory(Path.Combine(Program.Root, "stubs/AccountService/files/beta")).FullName
+        Dim target = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        File.WriteAllText(Path.Combine(target, "1.0.0"), "")
+        Try
+            Ui.Run(Sub()
+                       Ui.OnDialog = Function(f) ClickOk(f)
+                       Dim unreadable As New Upgradation("", "")
+                       unreadable.Show()
+                       Assert.True(Ui.Pump(Function() Ui.Messages.Any()))
+                       Directory.Delete(beta)
+                       Ui.Messages.Clear()
+
+                       Dim form As New Upgradation("", "")
+                       form.Show()
+                       Dim list = Ui.Find(Of ListBox)(form, "ListBox1"), download = Ui.Find(Of Button)(form, "Button下载")
+                       Assert.True(Ui.Pump(Function() list.Items.Count > 0))
+                       list.SelectedItem = "1.0.0"
+                       ModelShare.上次浏览文件夹位置 = target
+                       download.PerformClick()
+                       Assert.True(Ui.Pump(Function() Ui.Messages.Any()))
+                       Assert.True(download.Enabled)
+                       Assert.False(Ui.Find(Of ProgressBar)(form, "ProgressBar1").Visible)
+                   End Sub)
+        Finally
+            If Directory.Exists(beta) Then Directory.Delete(beta)
+            Directory.Delete(target, True)
+        End Try
+    End Sub
+
+    <Fact>
     Sub DownloadRefusesAFileNameOutsideTheFolder()
         Dim combine = GetType(Upgradation).GetMethod("CombineInsideFolder", BindingFlags.Static Or BindingFlags.NonPublic)
         Dim folder = Path.Combine(Path.GetTempPath(), "1.0.0")

@@ -15,8 +15,11 @@ Public Class SettingsTests
         File.WriteAllLines(path, {"m工号=C003", "mNV=a=b"})
         read = Config.ReadConfig2(path)
         Assert.Equal("C003", read.m工号)
-        Assert.Equal(" ", read.mNV)
+        Assert.Equal("a=b", read.mNV)
         Assert.Equal("zh", read.mLanguage)
+
+        Ui.Run(Sub() Config.WriteConfig2(New ConfigModel, System.IO.Path.Combine(path, "missing", "Config.config")))
+        Assert.Single(Ui.Messages)
         File.Delete(path)
     End Sub
 
@@ -38,6 +41,8 @@ Public Class SettingsTests
                 Dim fallback = handler.ReadConfig()
                 Assert.Equal(New ConfigEntity().BaseAddress, fallback.BaseAddress)
                 Assert.Equal("", fallback.UserName)
+                File.WriteAllText(handler.GetConfigFilePath(), "")
+                Assert.Equal(New ConfigEntity().BaseAddress, handler.ReadConfig().BaseAddress)
             End Sub)
     End Sub
 End Class

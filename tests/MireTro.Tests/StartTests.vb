@@ -5,12 +5,14 @@ Public Class StartTests
 
     <Fact>
     Sub FirstStartShowsThePickerAndWritesBothFiles()
+        ConfigurationFactory(Of ConfigEntity).CreateConfigHandler().ConfigEntity.Language = "zh-cn"
         Ui.Run(Sub()
                    File.Delete(MireTro.IO.BaseConfigPath)
                    Dim pickers = 0
                    Ui.OnDialog = Function(f)
                                      If TypeOf f IsNot F0_Language Then Return False
                                      pickers += 1
+                                     Assert.Equal("简体中文", Ui.Find(Of ComboBox)(f, "ComboBoxLanguage").SelectedItem)
                                      Ui.Find(Of ComboBox)(f, "ComboBoxLanguage").SelectedItem = "English"
                                      Ui.Find(Of Button)(f, "Button确认").PerformClick()
                                      Return True
@@ -39,6 +41,8 @@ Public Class StartTests
         Assert.NotEqual(zh.服务器列表URL, en.服务器列表URL)
         Assert.Equal(zh.提示, Word_list.提示)
         Assert.Equal(zh.获取验证码, Word_list.获取验证码)
+        Program.SetLanguage("fr")
+        Assert.IsType(Of Language_zh)(LanguageHelper.基本语言)
         Program.SetLanguage("zh")
 
         Dim names = Languages.GetLanguageDictionary()
