@@ -1,5 +1,3 @@
-Imports MireTro.NormalConstants
-Imports MireTro.OnlineConstants
 Imports System.Net.Http
 Imports System.Threading
 Imports Newtonsoft.Json

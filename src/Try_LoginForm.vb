@@ -1,5 +1,4 @@
 Imports System.Net.Http
-Imports MireTro.Try_LoginSetting
 
 Public Class Try_LoginForm
 
