@@ -24,15 +24,15 @@ Public Class F0_Language
             End If
         Next
 
-        ' Load handlers run inside this call, so F0_Languageﾛｰﾄﾞ sees the filled list.
+        ' Load handlers run inside this call, so F0_Language_Load sees the filled list.
         MyBase.OnLoad(e)
     End Sub
 
-    Private Sub F0_Languageﾛｰﾄﾞ(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub F0_Language_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' English only when OnLoad found no saved language to select.
         If ComboBoxLanguage.SelectedIndex < 0 Then ComboBoxLanguage.SelectedIndex = 1
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button确认.Click
+    Private Sub Button确认_Click(sender As Object, e As EventArgs) Handles Button确认.Click
         ' Any text other than "English" gives "zh".
         Select Case ComboBoxLanguage.Text
             Case "English"

@@ -89,7 +89,7 @@ Public Class Try_PhoneReg
     End Sub
 
     Private Shared BizId As String
-    Private Async Sub Button2_Click(sender As Object, e As EventArgs) Handles Button注册试用.Click
+    Private Async Sub Button注册试用_Click(sender As Object, e As EventArgs) Handles Button注册试用.Click
         Dim userRegisterModel = New UserRegisterModel
         userRegisterModel.Email = Trim(TextBox邮箱.Text)
         ' The login password is the SHA-256 of the untrimmed code, which is why the code doubles
