@@ -74,7 +74,7 @@ Public Class Config
 
     Public Shared Sub WriteConfig2(m As ConfigModel, ConfFilePath As String)
         '使用反射动态获取所有属性
-        Dim mProps As PropertyInfo() = m.[GetType]().GetProperties()
+        Dim mProps As PropertyInfo() = m.GetType().GetProperties()
 
         '将属性值拼接为 key=value 的格式写入文件
         Dim lines As New StringBuilder()
@@ -114,7 +114,7 @@ Public Class Config
             Dim value As String = parts(1)
             'parts(0) => key
 
-            Dim mProp As PropertyInfo = mConfig1.[GetType]().GetProperty(key)
+            Dim mProp As PropertyInfo = mConfig1.GetType().GetProperty(key)
             If mProp IsNot Nothing Then
                 Select Case mProp.PropertyType.Name
                     Case "Int32"
@@ -122,7 +122,7 @@ Public Class Config
                         ' in this function catches it.
                         mProp.SetValue(mConfig1, Convert.ToInt32(value))
                     Case "String"
-                        mProp.SetValue(mConfig1, Convert.ToString(value))
+                        mProp.SetValue(mConfig1, value)
                     Case "Boolean"
                         ' Accepts "True"/"False" in any case, which is what WriteConfig2 writes
                         ' for Boolean.

@@ -108,7 +108,7 @@ Public Class LanguageHelper
     Private Shared Sub ApplyResouce(item As ToolStripItem, resources As ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
         ' Strict subclass test; nested drop-down items are handled by recursion.
-        If item.[GetType]().IsSubclassOf(GetType(ToolStripDropDownItem)) Then
+        If item.GetType().IsSubclassOf(GetType(ToolStripDropDownItem)) Then
             Dim dropDownItem As ToolStripDropDownItem = TryCast(item, ToolStripDropDownItem)
             If dropDownItem.DropDownItems.Count > 0 Then
                 For Each dropdownSubItem As ToolStripItem In dropDownItem.DropDownItems

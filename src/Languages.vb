@@ -18,7 +18,7 @@ Public Class Languages
         Dim item As New Dictionary(Of String, String)()
         ' GetProperties includes public shared properties, so these static values are read through
         ' the instance.
-        Dim propertys() As PropertyInfo = languages.[GetType]().GetProperties()
+        Dim propertys() As PropertyInfo = languages.GetType().GetProperties()
 
         For Each p As PropertyInfo In propertys
             Dim epd As LanguageAttribute = p.GetCustomAttribute(Of LanguageAttribute)()

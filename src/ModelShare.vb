@@ -42,7 +42,7 @@ Public Class ModelShare
                     Dim fs As New FileStream(Filepath, FileMode.Open)
                     Dim sr As New StreamReader(fs)
                     Dim myStr As String
-                    myStr = sr.ReadToEnd.ToString()
+                    myStr = sr.ReadToEnd()
                     ' Closing the reader also closes fs, so WriteAllText below can reopen the
                     ' file.
                     sr.Close()
@@ -82,10 +82,7 @@ Public Class ModelShare
             ss = allChar.Substring(rd.Next(0, allChar.Length), 1)
             sb.Append(ss)
         Next
-        Dim sss As String
-        sss = sb.ToString()
-        sb = Nothing
-        Return sss
+        Return sb.ToString()
 
     End Function
 #Region "  继续ﾗｲセンス"
@@ -327,7 +324,6 @@ Public Class ModelShare
         ' including after an exception, return "" without checking.
         If 判断是否使用代理服务器flag Then Return ""
         判断是否使用代理服务器flag = True
-        Dim 是否使用代理服务器flag As Boolean = False
         Dim proxy As IWebProxy
         proxy = WebRequest.GetSystemWebProxy()
         ' A bypassed or direct address returns "", so callers see an empty string when no proxy is
@@ -335,7 +331,6 @@ Public Class ModelShare
         If proxy.IsBypassed(New Uri(ip)) Then
             Return ""
         Else
-            是否使用代理服务器flag = True
             Dim tmpproxy As Uri
             tmpproxy = proxy.GetProxy(New Uri(ip))
             MsgBox(Word_list.正在使用代理服务器 + tmpproxy.ToString(), MsgBoxStyle.Information, Word_list.警告)
@@ -416,7 +411,6 @@ Public Class ModelShare
     End Function
     '获取软件安装路径，正常情况下，我们在安装软件的同时，windows系统会自动在注册表里，创建有关安装软件的一些“固化”信息。
     Public Shared Function SoftPath_Check(SoftName As String) As String
-        Dim TempSoftName As String = SoftName
         Dim RegPath As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
         Using RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(RegPath)
             Dim SubKeyNameArr() As String = RegKey.GetSubKeyNames()
@@ -426,7 +420,7 @@ Public Class ModelShare
                     ' This is a case-sensitive substring match, and the first matching uninstall
                     ' entry in enumeration order wins. Only the registry view of the current
                     ' process is searched.
-                    If Not String.IsNullOrEmpty(DisplayName) AndAlso DisplayName.Contains(TempSoftName) Then
+                    If Not String.IsNullOrEmpty(DisplayName) AndAlso DisplayName.Contains(SoftName) Then
                         Dim Location As String = DirectCast(SubKey.GetValue("InstallLocation"), String)
                         ' This is returned even when InstallLocation is absent, so a match can
                         ' still yield Nothing without trying later entries.
@@ -487,7 +481,7 @@ Public Class ModelShare
     End Function
     Public Shared Async Function 异步方法判断文件存在(Str_File As String) As Task
         '调用异步方法检查文件是否存在
-        Dim fileExists = Await CheckFileExistsWithTimeout(Str_File)
+        Await CheckFileExistsWithTimeout(Str_File)
     End Function
     Public Shared Async Function CheckFileExistsWithTimeout(filePath As String) As Task(Of Boolean)
         ' 创建一个Timeout为一秒的CancellationTokenSource对象

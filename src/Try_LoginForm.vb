@@ -100,8 +100,6 @@ Public Class Try_LoginForm
                 Dim errorText As Object = response.StatusCode.ToString
                 Dim js = Await response.Content.ReadAsStringAsync
                 Dim er_res = String.Join(vbNewLine, errorCode, errorText, js)
-                errorCode = Nothing
-                errorText = Nothing
                 Dim result_ad = Replace(er_res, 999, "")
                 Throw New Exception(result_ad)
 

@@ -13,12 +13,10 @@ Public Class Try_PhoneReg
     End Sub
     Private Sub TextBox手机号_TextChanged(sender As Object, e As EventArgs) Handles TextBox手机号.TextChanged
         ' The user name always mirrors the phone number.
-        Dim CopyUserName As String = TextBox手机号.Text
-        TextBox用户名.Text = CopyUserName
+        TextBox用户名.Text = TextBox手机号.Text
     End Sub
     Private Sub PhoneReg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim CopyOpenWebStr As String = Me.Text
-        Me.Text = CopyOpenWebStr & "  " & ModelShare.完整版号
+        Me.Text = Me.Text & "  " & ModelShare.完整版号
     End Sub
 
     Private Sub TextBox邮箱_Leave(sender As Object, e As EventArgs) Handles TextBox邮箱.Leave
@@ -75,7 +73,6 @@ Public Class Try_PhoneReg
             Else
                 Dim err As Object = response.StatusCode
                 MessageBox.Show(String.Join(vbNewLine, New Object() {err, Await response.Content.ReadAsStringAsync()}))
-                err = Nothing
                 Exit Sub
             End If
 
@@ -126,7 +123,6 @@ Public Class Try_PhoneReg
             Else
                 Dim err As Object = response.StatusCode
                 MessageBox.Show(String.Join(vbNewLine, New Object() {err, Await response.Content.ReadAsStringAsync()}))
-                err = Nothing
                 Exit Sub
             End If
         Catch ex As Exception
