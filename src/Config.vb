@@ -97,7 +97,7 @@ Public Class Config
     Public Shared Function ReadConfig2(Conffilepath As String) As ConfigModel
         Dim mConfig1 As New ConfigModel()
 
-        '四、读取配置函数 ReadConfig
+        '读取配置函数 ReadConfig2
         '关键：通过类型字符串判断，确保赋值类型正确（Int32/String/Boolean 都要处理）
         '每行必须包含 '=' 号，且键名必须对应 ConfigModel 中的属性名，格式才是有效的。'=前面的字符串跟属性名称一样的，后面的值就赋值给属性，根据属性的类型将赋值的数值转换成正确类型的
         '读取所有行import System.IO，引用命名空间

@@ -150,13 +150,13 @@ Public Class ModelShare
 #End Region
     Public Shared Function Shared浏览文件夹返回路径() As String
         Dim dlg1 As New FolderBrowserDialog()
-        '1.2、设置属性
+        '设置属性
         If 上次浏览文件夹位置 Is Nothing Then
             上次浏览文件夹位置 = dlg1.SelectedPath
         Else
             dlg1.SelectedPath = 上次浏览文件夹位置
         End If
-        '1.4、显示
+        '显示
         If dlg1.ShowDialog() = DialogResult.OK Then
             上次浏览文件夹位置 = dlg1.SelectedPath
             Return dlg1.SelectedPath
@@ -207,8 +207,8 @@ Public Class ModelShare
         ' InStrRev is 1-based and searches for the last dot anywhere in the string, keeping any
         ' directory part. For example, "C:\a\b.c.txt" gives 16 and Left(…, 15) gives "C:\a\b.c". A
         ' name without a dot gives 0 and a length of -1, which Left rejects.
-        Dim nndz As Integer = InStrRev(Filename, ".")
-        CNVK_CNVnoPath = Left(Filename, nndz - 1)
+        Dim lastDot As Integer = InStrRev(Filename, ".")
+        CNVK_CNVnoPath = Left(Filename, lastDot - 1)
     End Function
     Public Shared Function CNVK_cnv(filepath As String) As String
         CNVK_cnv = Path.GetFileNameWithoutExtension(filepath)
@@ -287,13 +287,13 @@ Public Class ModelShare
     Public Shared Sub 删除文件夹及子目录子文件(FolderPath As String)
         ' Files are deleted first, then each subfolder recursively, then the folder itself.
         If Not FolderExist(FolderPath) Then Exit Sub
-        Dim apple() As String = System.IO.Directory.GetFiles(FolderPath)
+        Dim str_files() As String = System.IO.Directory.GetFiles(FolderPath)
         Dim str_dirs() As String = System.IO.Directory.GetDirectories(FolderPath)
-        For Each ss As String In apple
-            DeleteFile(ss)
+        For Each filePath As String In str_files
+            DeleteFile(filePath)
         Next
-        For Each sss As String In str_dirs
-            删除文件夹及子目录子文件(sss)
+        For Each subFolder As String In str_dirs
+            删除文件夹及子目录子文件(subFolder)
         Next
         DeleteFolder(FolderPath)
     End Sub

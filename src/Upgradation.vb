@@ -69,8 +69,8 @@ Public Class Upgradation
         Dim response As HttpResponseMessage = Await Assistant.HttpClient.GetAsync($"upgradation/{version}")
         If response.IsSuccessStatusCode Then
             Dim sourceInfo As DirectoryInfo = Nothing
-            Dim item = Await response.Content.ReadFromJsonAsync(Of String())()
-            For Each filename As String In item
+            Dim filenames = Await response.Content.ReadFromJsonAsync(Of String())()
+            For Each filename As String In filenames
                 Dim fileresponse As HttpResponseMessage = Await Assistant.HttpClient.GetAsync($"upgradation/{version}/{filename}")
                 If fileresponse.IsSuccessStatusCode Then
                     Dim stream As Stream = Await fileresponse.Content.ReadAsStreamAsync()
@@ -126,8 +126,8 @@ Public Class Upgradation
     Private Async Function RefreshData() As Task
         Dim response As HttpResponseMessage = Await Assistant.HttpClient.GetAsync("upgradation/versions")
         If response.IsSuccessStatusCode Then
-            Dim version = Await response.Content.ReadFromJsonAsync(Of Version())()
-            ListBox1.DataSource = version.Select(Function(x) x.ToString).ToArray
+            Dim versions = Await response.Content.ReadFromJsonAsync(Of Version())()
+            ListBox1.DataSource = versions.Select(Function(x) x.ToString).ToArray
         Else
             MessageBox.Show(String.Join(vbCrLf, response.StatusCode, response.Content.ReadAsStringAsync().Result))
         End If
