@@ -38,13 +38,13 @@ Public Class Try_LoginSetting
         If selectedLanguage IsNot Nothing Then ConfigHandler.ConfigEntity.Language = LanguageDictionary(selectedLanguage) ' 获取对应的语言值
         ConfigHandler.ConfigEntity.BaseAddress = TextBox路由地址.Text
         ConfigHandler.SaveConfig()
-        MessageBox.Show(WORD_LIST.配置文件保存成功请重启软件)
+        MessageBox.Show(Word_list.配置文件保存成功请重启软件)
 
         Me.Close()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start("explorer.exe", WORD_LIST.服务器列表URL)
+        System.Diagnostics.Process.Start("explorer.exe", Word_list.服务器列表URL)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
